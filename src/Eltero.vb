@@ -315,6 +315,7 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
             ' columns used below. The bindings at step 20 look up a table named ProductDetail in
             ' DS12.
             Helper.GetResult(Con, Creteria, "ssp_TransferCopyDetail4CNPrint", True, Nothing, DS12, Nothing, Nothing)
+            DS12.Tables(0).TableName = "ProductDetail"
 
             strStep = "19"
             Dim lnCount As Integer = 0
