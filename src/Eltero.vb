@@ -29,7 +29,7 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
         Dim RTOPrint As RTOPrint4Header
         Try
             strStep = "1"
-            Dim CTNR As New ElteroWatchesCNDetails
+            Dim DetailPrint As New ElteroWatchesCNDetails
 
             ' The connection is opened only if it is not already open. It is kept in a field and
             ' is not closed here.
@@ -55,45 +55,45 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
             lnStoreCode = Print_StoreCode
 
             strStep = "3"
-            Dim Creteria As Hashtable
-            Creteria = New Hashtable
+            Dim Criteria As Hashtable
+            Criteria = New Hashtable
             ' The header, detail and dataset queries all use these same five keys for the same
             ' transfer.
-            Creteria.Add("ToDate", Print_TransactionDate)
-            Creteria.Add("ToNumber", Print_TransactionNumber)
-            Creteria.Add("ToStore", Print_ToStoreCode)
-            Creteria.Add("FromStore", Print_StoreCode)
-            Creteria.Add("ToSeries", Print_TransactionSeries)
+            Criteria.Add("ToDate", Print_TransactionDate)
+            Criteria.Add("ToNumber", Print_TransactionNumber)
+            Criteria.Add("ToStore", Print_ToStoreCode)
+            Criteria.Add("FromStore", Print_StoreCode)
+            Criteria.Add("ToSeries", Print_TransactionSeries)
             ' This returns XML that is parsed at step 11. It must contain
             ' //TransferOutCopy/TransferOut, because that node supplies the date and FYear.
-            strResult = ToPrintHelper.GetTransferOutCopyHeader4Print(Con, Creteria, lsPrecision, lsFormatOptionQty)
+            strResult = ToPrintHelper.GetTransferOutCopyHeader4Print(Con, Criteria, lsPrecision, lsFormatOptionQty)
 
             Dim XRep As DevExpress.XtraReports.UI.XtraReport
 
             strStep = "4"
             Try
-                CTNR.StoreCode = Print_StoreCode
-                CTNR.TransactionDate = Print_TransactionDate
-                CTNR.TransactionNumber = Print_TransactionNumber
-                CTNR.TransactionSeries = Print_TransactionSeries
-                CTNR.ToStoreCode = Print_ToStoreCode
-                CTNR.Type = Print_Type
+                DetailPrint.StoreCode = Print_StoreCode
+                DetailPrint.TransactionDate = Print_TransactionDate
+                DetailPrint.TransactionNumber = Print_TransactionNumber
+                DetailPrint.TransactionSeries = Print_TransactionSeries
+                DetailPrint.ToStoreCode = Print_ToStoreCode
+                DetailPrint.Type = Print_Type
 
                 ' A failure while building the subreport is wrapped with a "Detail" prefix. The
                 ' outer handler then reports it as step 4.
-                XRep = CTNR.CreatePrint()
+                XRep = DetailPrint.CreatePrint()
             Catch Ex As Exception
                 Throw New ApplicationException("Detail" & Ex.Message)
             End Try
 
             strStep = "5"
-            Creteria = New Hashtable
-            Creteria.Add("ToDate", Print_TransactionDate)
-            Creteria.Add("ToNumber", Print_TransactionNumber)
-            Creteria.Add("ToStore", Print_ToStoreCode)
-            Creteria.Add("FromStore", Print_StoreCode)
-            Creteria.Add("ToSeries", Print_TransactionSeries)
-            lsCN_Details = ToPrintHelper.GetTransferOutCopyDetail4Print(Con, Creteria, 0, lsPrecision, lsFormatOptionQty)
+            Criteria = New Hashtable
+            Criteria.Add("ToDate", Print_TransactionDate)
+            Criteria.Add("ToNumber", Print_TransactionNumber)
+            Criteria.Add("ToStore", Print_ToStoreCode)
+            Criteria.Add("FromStore", Print_StoreCode)
+            Criteria.Add("ToSeries", Print_TransactionSeries)
+            lsCN_Details = ToPrintHelper.GetTransferOutCopyDetail4Print(Con, Criteria, 0, lsPrecision, lsFormatOptionQty)
 
             strStep = "6"
 
@@ -191,13 +191,13 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
             lxdDoc.LoadXml(strResult)
 
             strStep = "12"
-            Dim RRNode As XmlNode
-            RRNode = lxdDoc.DocumentElement.SelectSingleNode("//TransferOutCopy/TransferOut")
+            Dim lxnTransferOut As XmlNode
+            lxnTransferOut = lxdDoc.DocumentElement.SelectSingleNode("//TransferOutCopy/TransferOut")
             RTOPrint = New RTOPrint4Header
             strStep = "13"
 
 
-            Dim strcdsds1 As New StringBuilder
+            Dim strToStoreDetail As New StringBuilder
             ' The destination heading prefers the brand name. Otherwise it uses the store name.
             If lsToStoreBrand <> "" Then
                 RTOPrint.lblToStoreBrand.Text = lsToStoreBrand
@@ -209,45 +209,45 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
             ' lines. City and pincode are joined as "City - 600001", or just the city alone when
             ' there is no pincode.
             If lsToAddress1 <> "" Then
-                strcdsds1.Append(lsToAddress1)
-                strcdsds1.Append(vbCrLf)
+                strToStoreDetail.Append(lsToAddress1)
+                strToStoreDetail.Append(vbCrLf)
             End If
             If lsToAddress2 <> "" Then
-                strcdsds1.Append(lsToAddress2)
-                strcdsds1.Append(vbCrLf)
+                strToStoreDetail.Append(lsToAddress2)
+                strToStoreDetail.Append(vbCrLf)
             End If
             If lsToAddress3 <> "" Then
-                strcdsds1.Append(lsToAddress3)
-                strcdsds1.Append(vbCrLf)
+                strToStoreDetail.Append(lsToAddress3)
+                strToStoreDetail.Append(vbCrLf)
             End If
             If lsToStorePhoneNo <> "" Then
-                strcdsds1.Append(Trim("Phone : " & lsToStorePhoneNo))
-                strcdsds1.AppendLine()
+                strToStoreDetail.Append(Trim("Phone : " & lsToStorePhoneNo))
+                strToStoreDetail.AppendLine()
             End If
             If lsToStoreCity <> "" Then
                 If lsToStorePincode <> "" Then
-                    strcdsds1.Append(lsToStoreCity & " - " & lsToStorePincode)
-                    strcdsds1.Append(vbCrLf)
+                    strToStoreDetail.Append(lsToStoreCity & " - " & lsToStorePincode)
+                    strToStoreDetail.Append(vbCrLf)
                 Else
-                    strcdsds1.Append(lsToStoreCity)
-                    strcdsds1.Append(vbCrLf)
+                    strToStoreDetail.Append(lsToStoreCity)
+                    strToStoreDetail.Append(vbCrLf)
                 End If
             End If
 
             If lsToTinno <> "" Then
-                strcdsds1.Append(Trim("TIN Number : " & lsToTinno))
-                strcdsds1.AppendLine()
+                strToStoreDetail.Append(Trim("TIN Number : " & lsToTinno))
+                strToStoreDetail.AppendLine()
             End If
             ' The CST line comes last and gets no trailing line break.
             If lsToCSTNo <> "" Then
-                strcdsds1.Append(Trim("CST Number  : " & lsToCSTNo))
+                strToStoreDetail.Append(Trim("CST Number  : " & lsToCSTNo))
             End If
 
             strStep = "14"
-            RTOPrint.lblToStoreDetail.Text = strcdsds1.ToString
+            RTOPrint.lblToStoreDetail.Text = strToStoreDetail.ToString
 
 
-            Dim strcdsds As New StringBuilder
+            Dim strFromStoreDetail As New StringBuilder
             strStep = "15"
             If lsStoreBrand <> "" Then
                 RTOPrint.lblFromStoreName.Text = lsStoreBrand
@@ -261,26 +261,26 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
             ' The sending block leaves out TIN and CST and does not end the city line with a
             ' break. TIN and CST go to their own labels below.
             If lsAddress1 <> "" Then
-                strcdsds.Append(lsAddress1)
-                strcdsds.Append(vbCrLf)
+                strFromStoreDetail.Append(lsAddress1)
+                strFromStoreDetail.Append(vbCrLf)
             End If
             If lsAddress2 <> "" Then
-                strcdsds.Append(lsAddress2)
-                strcdsds.Append(vbCrLf)
+                strFromStoreDetail.Append(lsAddress2)
+                strFromStoreDetail.Append(vbCrLf)
             End If
             If lsAddress3 <> "" Then
-                strcdsds.Append(lsAddress3)
-                strcdsds.Append(vbCrLf)
+                strFromStoreDetail.Append(lsAddress3)
+                strFromStoreDetail.Append(vbCrLf)
             End If
             If lsLandLine <> "" Then
-                strcdsds.Append(Trim("Phone : " & lsLandLine))
-                strcdsds.AppendLine()
+                strFromStoreDetail.Append(Trim("Phone : " & lsLandLine))
+                strFromStoreDetail.AppendLine()
             End If
             If lsStoreCity <> "" Then
                 If lsPincode <> "" Then
-                    strcdsds.Append(lsStoreCity & " - " & lsPincode)
+                    strFromStoreDetail.Append(lsStoreCity & " - " & lsPincode)
                 Else
-                    strcdsds.Append(lsStoreCity)
+                    strFromStoreDetail.Append(lsStoreCity)
                 End If
             End If
 
@@ -292,30 +292,28 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
             End If
 
             strStep = "16"
-            RTOPrint.lblFromStore.Text = strcdsds.ToString
+            RTOPrint.lblFromStore.Text = strFromStoreDetail.ToString
 
             strStep = "17"
-            RTOPrint.lblIssueDate.Text = RRNode.Attributes("TransferOutDate").Value
+            RTOPrint.lblIssueDate.Text = lxnTransferOut.Attributes("TransferOutDate").Value
             ' The note number is the FYear attribute followed by " / " and the transaction number,
             ' for example "<FYear> / 125".
-            RTOPrint.lblConNote.Text = RRNode.Attributes("FYear").Value & " / " & Print_TransactionNumber
+            RTOPrint.lblConNote.Text = lxnTransferOut.Attributes("FYear").Value & " / " & Print_TransactionNumber
 
             strStep = "18"
-            Dim Ds As New DataSet("ProductDetail")
-            Dim DS12 As New DataSet
+            Dim Ds As New DataSet
 
-            Creteria = New Hashtable
-            Creteria.Add("ToDate", Print_TransactionDate)
-            Creteria.Add("ToNumber", Print_TransactionNumber)
-            Creteria.Add("ToStore", Print_ToStoreCode)
-            Creteria.Add("FromStore", Print_StoreCode)
-            Creteria.Add("ToSeries", Print_TransactionSeries)
-            Creteria.Add("Mode", 0)
-            ' DS12 is filled here. Its first table supplies the Commodity, Quantity and Amount
-            ' columns used below. The bindings at step 20 look up a table named ProductDetail in
-            ' DS12.
-            Helper.GetResult(Con, Creteria, "ssp_TransferCopyDetail4CNPrint", True, Nothing, DS12, Nothing, Nothing)
-            DS12.Tables(0).TableName = "ProductDetail"
+            Criteria = New Hashtable
+            Criteria.Add("ToDate", Print_TransactionDate)
+            Criteria.Add("ToNumber", Print_TransactionNumber)
+            Criteria.Add("ToStore", Print_ToStoreCode)
+            Criteria.Add("FromStore", Print_StoreCode)
+            Criteria.Add("ToSeries", Print_TransactionSeries)
+            Criteria.Add("Mode", 0)
+            ' Ds is filled here. Its first table supplies the Commodity, Quantity and Amount
+            ' columns used below. The bindings at step 20 look up a table named ProductDetail in Ds.
+            Helper.GetResult(Con, Criteria, "ssp_TransferCopyDetail4CNPrint", True, Nothing, Ds, Nothing, Nothing)
+            Ds.Tables(0).TableName = "ProductDetail"
 
             strStep = "19"
             Dim lnCount As Integer = 0
@@ -325,14 +323,14 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
             ' These columns are added to the fetched table before the rows are walked. SiNo is a
             ' 1-based running serial number. Qty receives each row's Quantity formatted with the
             ' store's quantity format.
-            Dim cas As DataColumn = New DataColumn("SiNo", System.Type.GetType("System.Int32"))
-            Dim css As DataColumn = New DataColumn("Qty", System.Type.GetType("System.Decimal"))
+            Dim colSiNo As DataColumn = New DataColumn("SiNo", System.Type.GetType("System.Int32"))
+            Dim colQty As DataColumn = New DataColumn("Qty", System.Type.GetType("System.Decimal"))
 
-            DS12.Tables(0).Columns.Add(cas)
-            DS12.Tables(0).Columns.Add(css)
+            Ds.Tables(0).Columns.Add(colSiNo)
+            Ds.Tables(0).Columns.Add(colQty)
 
-            Dim TotCount As Integer = DS12.Tables(0).Rows.Count
-            For Each dr As DataRow In DS12.Tables(0).Rows
+            Dim TotCount As Integer = Ds.Tables(0).Rows.Count
+            For Each dr As DataRow In Ds.Tables(0).Rows
                 lnCount = lnCount + 1
                 dr("SiNo") = lnCount
                 dr("Qty") = Format(dr("Quantity"), lsFormatOptionQty)
@@ -355,12 +353,12 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
 
 
             strStep = "20"
-            RTOPrint.DataSource = DS12
+            RTOPrint.DataSource = Ds
             RTOPrint.DataMember = "ProductDetail"
-            RTOPrint.cellSiNo.DataBindings.Add("Text", DS12, "ProductDetail.SiNo")
-            RTOPrint.cellCompanyName.DataBindings.Add("Text", DS12, "ProductDetail.Commodity")
-            RTOPrint.cellQuantity.DataBindings.Add("Text", DS12, "ProductDetail.Qty")
-            RTOPrint.cellAmount.DataBindings.Add("Text", DS12, "ProductDetail.Amount")
+            RTOPrint.cellSiNo.DataBindings.Add("Text", Ds, "ProductDetail.SiNo")
+            RTOPrint.cellCompanyName.DataBindings.Add("Text", Ds, "ProductDetail.Commodity")
+            RTOPrint.cellQuantity.DataBindings.Add("Text", Ds, "ProductDetail.Qty")
+            RTOPrint.cellAmount.DataBindings.Add("Text", Ds, "ProductDetail.Amount")
             ' The "Fixed" format shows the amount total with two decimals, so 1234.5 prints as
             ' "1234.50". The quantity total uses the same format as each row's Qty.
             RTOPrint.cellTotAmt.Text = Format(lnAmount, "Fixed")

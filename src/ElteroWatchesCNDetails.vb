@@ -29,17 +29,17 @@ Public Class ElteroWatchesCNDetails
         Dim lsPrecision As String = Helper.GetPrecision4FormatFnc(Store.Precision())
         Dim lsFormatOptionQty As String = Helper.GetPrecision4XtraReportQty(Con, False, StoreCode, False, Nothing, False, Nothing)
 
-        Dim Creteria As New Hashtable
-        Creteria.Add("ToDate", TransactionDate)
-        Creteria.Add("ToNumber", TransactionNumber)
-        Creteria.Add("ToStore", ToStoreCode)
-        Creteria.Add("FromStore", StoreCode)
-        Creteria.Add("ToSeries", TransactionSeries)
+        Dim Criteria As New Hashtable
+        Criteria.Add("ToDate", TransactionDate)
+        Criteria.Add("ToNumber", TransactionNumber)
+        Criteria.Add("ToStore", ToStoreCode)
+        Criteria.Add("FromStore", StoreCode)
+        Criteria.Add("ToSeries", TransactionSeries)
         Dim lxdDoc As New XmlDocument
-        lxdDoc.LoadXml(ToPrintHelper.GetTransferOutCopyHeader4Print(Con, Creteria, lsPrecision, lsFormatOptionQty))
-        Dim RRNode As XmlNode = lxdDoc.SelectSingleNode("//TransferOutCopy/TransferOut")
+        lxdDoc.LoadXml(ToPrintHelper.GetTransferOutCopyHeader4Print(Con, Criteria, lsPrecision, lsFormatOptionQty))
+        Dim lxnTransferOut As XmlNode = lxdDoc.SelectSingleNode("//TransferOutCopy/TransferOut")
         Dim Ds As New DataSet
-        Ds.ReadXml(New StringReader(ToPrintHelper.GetTransferOutCopyDetail4Print(Con, Creteria, 0, lsPrecision, lsFormatOptionQty)))
+        Ds.ReadXml(New StringReader(ToPrintHelper.GetTransferOutCopyDetail4Print(Con, Criteria, 0, lsPrecision, lsFormatOptionQty)))
 
         Dim FromStore As XmlNode = GetStoreNode(StoreCode)
         Dim ToStore As XmlNode = GetStoreNode(ToStoreCode)
@@ -63,11 +63,11 @@ Public Class ElteroWatchesCNDetails
         RTOPrint.lblSupTIN.Text = ToStore.Attributes("TINNumber").Value
         RTOPrint.lblToCst.Text = ToStore.Attributes("CSTNumber").Value
 
-        RTOPrint.lblGRNDate.Text = RRNode.Attributes("TransferOutDate").Value
+        RTOPrint.lblGRNDate.Text = lxnTransferOut.Attributes("TransferOutDate").Value
         RTOPrint.lblGRNno.Text = TransactionSeries & TransactionNumber
-        RTOPrint.lblRemarks.Text = RRNode.Attributes("Remarks").Value
-        RTOPrint.cellTotalQty.Text = RRNode.Attributes("TotalQty").Value
-        RTOPrint.lblTotalAmt.Text = RRNode.Attributes("TotalAmount").Value
+        RTOPrint.lblRemarks.Text = lxnTransferOut.Attributes("Remarks").Value
+        RTOPrint.cellTotalQty.Text = lxnTransferOut.Attributes("TotalQty").Value
+        RTOPrint.lblTotalAmt.Text = lxnTransferOut.Attributes("TotalAmount").Value
 
         RTOPrint.DataSource = Ds
         RTOPrint.DataMember = "TransferOutDetail"
