@@ -14,7 +14,6 @@ Imports Fennoren.Shopaid.Data4Sql
 ''' </summary>
 Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
     Dim Con As DbConnection
-    Dim Cmd As DbCommand
 
     ''' <summary>
     ''' StoreCode, ToStoreCode, TransactionDate, TransactionNumber, TransactionSeries and Type must
@@ -48,11 +47,6 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
 
             lsPrecision = Helper.GetPrecision4FormatFnc(Store.Precision())
             lsFormatOptionQty = Helper.GetPrecision4XtraReportQty(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
-
-            Dim strPrimaryId As String
-            strPrimaryId = Print_TransactionSeries & Print_TransactionNumber
-            Dim lnStoreCode As Integer
-            lnStoreCode = Print_StoreCode
 
             strStep = "3"
             Dim Criteria As Hashtable
@@ -323,8 +317,8 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
             ' These columns are added to the fetched table before the rows are walked. SiNo is a
             ' 1-based running serial number. Qty receives each row's Quantity formatted with the
             ' store's quantity format.
-            Dim colSiNo As DataColumn = New DataColumn("SiNo", System.Type.GetType("System.Int32"))
-            Dim colQty As DataColumn = New DataColumn("Qty", System.Type.GetType("System.Decimal"))
+            Dim colSiNo As DataColumn = New DataColumn("SiNo", GetType(Integer))
+            Dim colQty As DataColumn = New DataColumn("Qty", GetType(Decimal))
 
             Ds.Tables(0).Columns.Add(colSiNo)
             Ds.Tables(0).Columns.Add(colQty)
@@ -373,7 +367,7 @@ Public Class Eltero : Implements Shopaid.Interfaces.ITOPrint
             strStep = "22"
             Dim lnNoOfEmptyLines As Integer
 
-            lnNoOfEmptyLines = Helper.GetOptionValue(1, 20, Convert.ToInt32(lnStoreCode), Con, Nothing)
+            lnNoOfEmptyLines = Helper.GetOptionValue(1, 20, Print_StoreCode, Con, Nothing)
             strStep = "23"
 
             ' The signature line uses the same brand-or-client fallback as the sending store
